@@ -20,6 +20,28 @@ Namespace Cylaza.Mediware.CAS.Domain
         ''' <summary>OpParamDto members that op_parameter does not hold: PDC_DESC is the description of opc_obproccode.</summary>
         Private Shared ReadOnly OtherColumns As String() = {"PDC_DESC", "hoc_creditcardexpdt", "MHC_USERWISECASHCLOSE"}
 
+        ''' <summary>The help lists of the OP parameter screen: table, code and description columns, and the branch column of those that belong to a branch.</summary>
+        Private Shared ReadOnly HelpLists As New Dictionary(Of String, String())(StringComparer.OrdinalIgnoreCase) From {
+            {"txtoutlet", {"mst_outlet", "ouc_code", "ouc_desc", "ouc_mhcode"}},
+            {"txtprocorderoutlet", {"mst_billoutlet", "bcc_code", "bcc_desc", "bcc_mhcode"}},
+            {"txtconsultbillingcounter", {"mst_counter", "cnc_code", "cnc_desc", "cnc_mhcode"}},
+            {"procedure", {"mst_procedure", "pdc_code", "pdc_desc", "pdc_mhcode"}},
+            {"txtpharmacyoutlet", {"mst_pharmacy", "phc_code", "phc_name", "phc_mhcode"}},
+            {"txtpharmacycounter", {"mst_pharmacycounter", "pcc_code", "pcc_desc", "pcc_mhcode"}},
+            {"txtbillserial", {"mst_billserial", "blc_code", "blc_desc", "blc_mhcode"}},
+            {"scheme", {"mst_scheme", "scc_code", "scc_desc", Nothing}},
+            {"creditcompany", {"mst_creditcompany", "crc_code", "crc_desc", Nothing}},
+            {"patienttype", {"mst_patienttype", "pt_code", "ptc_desc", Nothing}},
+            {"nationality", {"mst_nationality", "nac_code", "nac_desc", Nothing}}}
+
+        ''' <summary>The entries of a help list whose description holds the search word, of the given branch where the list belongs to one.</summary>
+        Public Function GetHelpList(ByVal listName As String, ByVal mhCode As String, ByVal search As String) As DataTable
+            Dim list As String() = Nothing
+            If listName Is Nothing OrElse Not HelpLists.TryGetValue(listName, list) Then Return New DataTable()
+            Return Fill("SELECT " & list(1) & ", " & list(2) & " FROM " & list(0) & " WHERE " & list(2) & " ILIKE '%' || @p0 || '%'" &
+                If(list(3) Is Nothing, "", " AND " & list(3) & " = @p1") & " ORDER BY " & list(2), If(search, ""), mhCode)
+        End Function
+
         Public Function Getpatienttype(ByVal search As String) As DataTable
             Return Fill("SELECT pt_code AS ""PT_CODE"", ptc_desc AS ""PTC_DESC"" FROM mst_patienttype WHERE ptc_desc ILIKE @p0 || '%' ORDER BY ptc_desc", search)
         End Function
