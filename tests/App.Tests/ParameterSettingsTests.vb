@@ -87,7 +87,18 @@ Public Class ParameterSettingsTests
     Public Sub AFailedSaveSaysSoAndIsLogged()
         screen.Open()
         Screen.Execute("ALTER TABLE app_log ADD CHECK (apc_mhcode <> 'B1')")
+        Dim logged As Long = Screen.LogLength()
         Assert.Contains("ShowError('Error','Data cannot be saved');", screen.Save("txtregistrationfee", "999"))
         Assert.Equal("150", Screen.Scalar("SELECT opn_regfee FROM op_parameter"))
+        Assert.Contains("Method : SaveParamData , Exception: 23514", Screen.LogAfter(logged))
+    End Sub
+
+    <Fact>
+    Public Sub AFailedLoadIsLoggedAndTheScreenStillOpens()
+        Screen.Execute("DROP VIEW v_op_parameter")
+        Dim logged As Long = Screen.LogLength()
+        screen.Open()
+        Assert.Equal("", screen.Value("txtoutlet"))
+        Assert.Contains("Method : LoadData , Exception: ", Screen.LogAfter(logged))
     End Sub
 End Class

@@ -10,6 +10,8 @@ Imports Npgsql
 ''' </summary>
 Public Class Screen
     Public Shared ReadOnly BaseUrl As String = If(Environment.GetEnvironmentVariable("OPPARAM_URL"), "http://127.0.0.1:8080")
+    ''' <summary>The log file that the served site's LogFile setting names.</summary>
+    Public Shared ReadOnly LogFile As String = If(Environment.GetEnvironmentVariable("OPPARAM_LOG"), "/srv/opparam/App_Data/logs/error.log")
     Public Const ConnectionString As String = "Host=127.0.0.1;Port=5432;Database=opparam;Username=opparam;Password=opparam"
 
     Private ReadOnly client As New HttpClient(New HttpClientHandler With {.CookieContainer = New CookieContainer()})
@@ -38,6 +40,15 @@ Public Class Screen
             connection.Open()
             Return New NpgsqlCommand(sql, connection).ExecuteScalar()
         End Using
+    End Function
+
+    ''' <summary>What the log file holds past the given length.</summary>
+    Public Shared Function LogAfter(ByVal length As Long) As String
+        Return If(File.Exists(LogFile), File.ReadAllText(LogFile).Substring(CInt(length)), "")
+    End Function
+
+    Public Shared Function LogLength() As Long
+        Return If(File.Exists(LogFile), New FileInfo(LogFile).Length, 0)
     End Function
 
     Public Function [Get](ByVal path As String) As String
