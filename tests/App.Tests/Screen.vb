@@ -29,10 +29,7 @@ Public Class Screen
     End Sub
 
     Public Shared Sub Execute(ByVal sql As String)
-        Using connection As New NpgsqlConnection(ConnectionString)
-            connection.Open()
-            Call New NpgsqlCommand(sql, connection).ExecuteNonQuery()
-        End Using
+        Scalar(sql)
     End Sub
 
     Public Shared Function Scalar(ByVal sql As String) As Object
