@@ -208,6 +208,7 @@ Partial Public Class op_parametersettings_aspx
         Dim ctrl As HtmlButton = New HtmlButton()
         btnSave = ctrl
         ctrl.ID = "btnSave"
+        CType(ctrl, IAttributeAccessor).SetAttribute("type", "button")
         CType(ctrl, IAttributeAccessor).SetAttribute("class", "NewButton")
         CType(ctrl, IAttributeAccessor).SetAttribute("accesskey", "S")
         CType(ctrl, IAttributeAccessor).SetAttribute("style", "width: 100px;" & vbCrLf & "                        height: 30px")

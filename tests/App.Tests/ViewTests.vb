@@ -37,5 +37,6 @@ Public Class ViewTests
         Next
         Assert.Contains("<script type=""text/javascript"" src=""../Scripts/jquery-1.10.2.min.js""></script>", screen.Html)
         Assert.Contains("jQuery v1.10.2", screen.Get("/Scripts/jquery-1.10.2.min.js"))
+        Assert.Matches("<button [^>]*\btype=""button""[^>]*>\s*Save \[Alt\+S\]", screen.Html)
     End Sub
 End Class
