@@ -42,7 +42,7 @@ INSERT INTO op_parameter (opc_mhcode, opc_char, opc_first, opc_oucode, opc_billo
     opc_modifyadvbook, opc_modifyrate_billing, opc_modifyadmfees, opc_modifysplfee, opc_tokenentry,
     opc_cptentryinbilling, opc_inscardpath, opc_inscardsavemode, opc_patientimagepath, opn_visitclosedays,
     opc_ptbillfeeback, opc_nationalidformat, opc_mobilenoformat, mhc_advancerefundreq, opc_rounding, opc_rndtype,
-    opn_round, opc_blockconsolbillpend)
+    opn_round, opc_blockconsolbillpend, opc_billhdroutlet, opc_billhdrcounter, opc_feemarkconsult)
 VALUES ('B1', 'Y', 'OP', 'OU1', 'BO1', 'C1',
     'Y', '15', 'N', 'A', '150', '100',
     '12', 'M', '50', '200', 'P08', '1001', '5001', '301', '401',
@@ -63,4 +63,4 @@ VALUES ('B1', 'Y', 'OP', 'OU1', 'BO1', 'C1',
     'N', 'Y', 'N', 'Y', 'N',
     'Y', '/data/inscards', 'F', '/data/photos', '30',
     'Y', '999-9999-9999999-9', '05X-XXXXXXX', 'Y', 'Y', 'F',
-    5, 'N');
+    5, 'N', 'BO1', 'C1', 'N');

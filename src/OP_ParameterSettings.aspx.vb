@@ -95,10 +95,10 @@ Partial Public Class OP_ParameterSettings
 
             '******* Bill Header******** start
             _addparam.OPC_BILLSL = ddlbillserialtype.Value
-            ' The bill header section sets the billing outlet and counter from its own hidden
-            ' fields.
-            _addparam.OPC_BILLOUTLET = hdnbillingoutlet.Value.Replace("'", "")
-            _addparam.opc_billcounter = hdnbillingcounter.Value.Replace("'", "")
+            ' The bill header section keeps its billing outlet and counter in members of its own,
+            ' apart from the procedure order outlet and the consultation billing counter.
+            _addparam.OPC_BILLHDROUTLET = hdnbillingoutlet.Value.Replace("'", "")
+            _addparam.OPC_BILLHDRCOUNTER = hdnbillingcounter.Value.Replace("'", "")
             If chkcash.Checked Then
                 _addparam.CNC_CASHTYPE = "Y"
             Else
@@ -401,9 +401,9 @@ Partial Public Class OP_ParameterSettings
                 _addparam.OPC_MODIFYRATE_BILLING = "N"
             End If
             If chkfeemarkconsultinvist.Checked Then
-                _addparam.OPC_DOCFEES = "Y"
+                _addparam.OPC_FEEMARKCONSULT = "Y"
             Else
-                _addparam.OPC_DOCFEES = "N"
+                _addparam.OPC_FEEMARKCONSULT = "N"
             End If
             If chkregfeemodi.Checked Then
                 _addparam.OPC_MODIFYADMFEES = "Y"

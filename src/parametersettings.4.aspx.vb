@@ -528,9 +528,7 @@ Partial Class OP_ParameterSettings
                 Else
                     chkmoditokeninvisit.Checked() = False
                 End If
-                ' "opc_docfees" resolves case-insensitively to OPC_DOCFEES, so this box always
-                ' loads with the same state as chkavoidfee.
-                If dtParamData.Rows(0).Item("opc_docfees").ToString() = "Y" Then
+                If dtParamData.Rows(0).Item("opc_feemarkconsult").ToString() = "Y" Then
                     chkfeemarkconsultinvist.Checked() = True
                 Else
                     chkfeemarkconsultinvist.Checked() = False
@@ -618,13 +616,10 @@ Partial Class OP_ParameterSettings
                 Else
                     ddllistallhelp.Value = "N"
                 End If
-                ' These read the same columns as the procedure-order outlet and the consultation
-                ' billing counter above. Both pairs of text and hidden fields therefore show the
-                ' same outlet and counter.
-                txtbillingoutlet.Value() = IIf(IsDBNull(dtParamData.Rows(0).Item("BCC_DESC").ToString()) = True, "", dtParamData.Rows(0).Item("BCC_DESC").ToString())
-                hdnbillingoutlet.Value() = IIf(IsDBNull(dtParamData.Rows(0).Item("opc_billoutlet").ToString()) = True, "", dtParamData.Rows(0).Item("opc_billoutlet").ToString())
-                txtbillingcounter.Value() = IIf(IsDBNull(dtParamData.Rows(0).Item("CNC_DESC").ToString()) = True, "", dtParamData.Rows(0).Item("CNC_DESC").ToString())
-                hdnbillingcounter.Value() = IIf(IsDBNull(dtParamData.Rows(0).Item("opc_billcounter").ToString()) = True, "", dtParamData.Rows(0).Item("opc_billcounter").ToString())
+                txtbillingoutlet.Value() = IIf(IsDBNull(dtParamData.Rows(0).Item("OPC_BILLHDROUTLETDesc").ToString()) = True, "", dtParamData.Rows(0).Item("OPC_BILLHDROUTLETDesc").ToString())
+                hdnbillingoutlet.Value() = IIf(IsDBNull(dtParamData.Rows(0).Item("opc_billhdroutlet").ToString()) = True, "", dtParamData.Rows(0).Item("opc_billhdroutlet").ToString())
+                txtbillingcounter.Value() = IIf(IsDBNull(dtParamData.Rows(0).Item("OPC_BILLHDRCOUNTERDesc").ToString()) = True, "", dtParamData.Rows(0).Item("OPC_BILLHDRCOUNTERDesc").ToString())
+                hdnbillingcounter.Value() = IIf(IsDBNull(dtParamData.Rows(0).Item("opc_billhdrcounter").ToString()) = True, "", dtParamData.Rows(0).Item("opc_billhdrcounter").ToString())
 
                 If dtParamData.Rows(0).Item("OPC_BILLSL").ToString() = "C" Then
                     ddlbillserialtype.Value = "C"

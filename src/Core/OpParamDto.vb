@@ -34,6 +34,8 @@ Namespace Cylaza.Mediware.CAS.Core
         Public Property OPC_PHOUTLET As String
         Public Property OPC_PHCOUNTER As String
         Public Property OPC_BILLSL As String
+        Public Property OPC_BILLHDROUTLET As String
+        Public Property OPC_BILLHDRCOUNTER As String
         Public Property CNC_CASHTYPE As String
         Public Property CNC_CREDITTYPE As String
         Public Property CNC_COMPLITYPE As String
@@ -120,6 +122,7 @@ Namespace Cylaza.Mediware.CAS.Core
         Public Property OPC_3RDASST As String
         Public Property OPC_GUEST As String
         Public Property OPC_DOCFEES As String
+        Public Property OPC_FEEMARKCONSULT As String
         Public Property OPC_DOCVISIT As String
         Public Property OPC_INSPAYMODE As String
         Public Property OPC_PAYROLL As String

@@ -33,7 +33,8 @@ Public Class ParameterSettingsTests
     Public Sub SaveStoresTheValuesAndOpeningShowsThem()
         screen.Open()
         Dim answer As String = screen.Save("txtregistrationfee", "175.50", "hdnoutlet", "OU2", "chkrefallow", Nothing,
-            "chkcompli", "on", "hdnpharmacyoutlet", "PH2", "ddlcreditexpiry", "H", "chkuserwscashclose", Nothing, "txtminimumdob", "05/03/1990")
+            "chkcompli", "on", "hdnpharmacyoutlet", "PH2", "ddlcreditexpiry", "H", "chkuserwscashclose", Nothing, "txtminimumdob", "05/03/1990",
+            "hdnprocorderoutlet", "BO2", "hdnconsultbillingcounter", "C2", "chkavoidfee", "on")
         Assert.Contains("ShowError('Info','Data saved successfully');", answer)
         Assert.Equal("175.50", Screen.Scalar("SELECT opn_regfee FROM op_parameter WHERE opc_mhcode = 'B1'"))
         Assert.Equal("PH2", Screen.Scalar("SELECT opc_phoutlet FROM mst_counter WHERE cnc_mhcode = 'B1' AND cnc_code = 'C1'"))
@@ -47,6 +48,10 @@ Public Class ParameterSettingsTests
         Assert.False(screen.IsChecked("chkrefallow"))
         Assert.True(screen.IsChecked("chkcompli"))
         Assert.False(screen.IsChecked("chkuserwscashclose"))
+        ' The bill header's outlet and counter, and the fee-marked consultation box, are settings of their own.
+        Assert.Equal("Lab Outlet|OP Counter 2|Procedure Outlet|OP Counter 1", String.Join("|", {"txtprocorderoutlet", "txtconsultbillingcounter", "txtbillingoutlet", "txtbillingcounter"}.Select(AddressOf screen.Value)))
+        Assert.True(screen.IsChecked("chkavoidfee"))
+        Assert.False(screen.IsChecked("chkfeemarkconsultinvist"))
     End Sub
 
     <Fact>
