@@ -11,7 +11,6 @@ Partial Public Class op_parametersettings_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlchkmoditokeninvisit() As HtmlInputCheckBox
-        Dim result As HtmlInputCheckBox
         Dim ctrl As HtmlInputCheckBox = New HtmlInputCheckBox()
         chkmoditokeninvisit = ctrl
         ctrl.TemplateControl = Me
@@ -20,13 +19,11 @@ Partial Public Class op_parametersettings_aspx
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "checkbox")
         ctrl.Name = "chkmoditokeninvisit"
         CType(ctrl, IAttributeAccessor).SetAttribute("style", "vertical-align: middle;")
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlchkfeemarkconsultinvist() As HtmlInputCheckBox
-        Dim result As HtmlInputCheckBox
         Dim ctrl As HtmlInputCheckBox = New HtmlInputCheckBox()
         chkfeemarkconsultinvist = ctrl
         ctrl.TemplateControl = Me
@@ -35,13 +32,11 @@ Partial Public Class op_parametersettings_aspx
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "checkbox")
         ctrl.Name = "chkfeemarkconsultinvist"
         CType(ctrl, IAttributeAccessor).SetAttribute("style", "vertical-align: middle;")
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlchkcptbsdselecbilling() As HtmlInputCheckBox
-        Dim result As HtmlInputCheckBox
         Dim ctrl As HtmlInputCheckBox = New HtmlInputCheckBox()
         chkcptbsdselecbilling = ctrl
         ctrl.TemplateControl = Me
@@ -50,13 +45,11 @@ Partial Public Class op_parametersettings_aspx
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "checkbox")
         ctrl.Name = "chkcptbsdselecbilling"
         CType(ctrl, IAttributeAccessor).SetAttribute("style", "vertical-align: middle;")
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlchkEnableRound() As HtmlInputCheckBox
-        Dim result As HtmlInputCheckBox
         Dim ctrl As HtmlInputCheckBox = New HtmlInputCheckBox()
         chkEnableRound = ctrl
         ctrl.TemplateControl = Me
@@ -65,38 +58,31 @@ Partial Public Class op_parametersettings_aspx
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "checkbox")
         ctrl.Name = "chkEnableRound"
         CType(ctrl, IAttributeAccessor).SetAttribute("style", "vertical-align: middle;")
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control67() As ListItem
-        Dim result As ListItem
         Dim item As ListItem = New ListItem()
         item.Text = "Normal"
         item.Value = "N"
-        result = item
-        Return result
+        Return item
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control68() As ListItem
-        Dim result As ListItem
         Dim item As ListItem = New ListItem()
         item.Text = "Backward"
         item.Value = "B"
-        result = item
-        Return result
+        Return item
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control69() As ListItem
-        Dim result As ListItem
         Dim item As ListItem = New ListItem()
         item.Text = "Forward"
         item.Value = "F"
-        result = item
-        Return result
+        Return item
     End Function
 
     <DebuggerNonUserCode()>
@@ -111,7 +97,6 @@ Partial Public Class op_parametersettings_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlddlOpc_Rndtype() As DropDownList
-        Dim result As DropDownList
         Dim ctrl As DropDownList = New DropDownList()
         ddlOpc_Rndtype = ctrl
         ctrl.TemplateControl = Me
@@ -121,59 +106,49 @@ Partial Public Class op_parametersettings_aspx
         Dim listWidth As Unit = New Unit(62.0R, UnitType.Percentage)
         list.Width = listWidth
         __BuildControl__control66(ctrl.Items)
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControltxtOpn_Round() As HtmlInputText
-        Dim result As HtmlInputText
         Dim ctrl As HtmlInputText = New HtmlInputText()
         txtOpn_Round = ctrl
         ctrl.TemplateControl = Me
         ctrl.ID = "txtOpn_Round"
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "text")
         CType(ctrl, IAttributeAccessor).SetAttribute("style", "text-align: right; width: 20%")
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControltxtpath() As HtmlInputText
-        Dim result As HtmlInputText
         Dim ctrl As HtmlInputText = New HtmlInputText()
         txtpath = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "text")
         ctrl.ID = "txtpath"
         CType(ctrl, IAttributeAccessor).SetAttribute("class", "textbox ")
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control70() As ListItem
-        Dim result As ListItem
         Dim item As ListItem = New ListItem()
         item.Value = "D"
         item.Text = "Databse "
-        result = item
-        Return result
+        Return item
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control71() As ListItem
-        Dim result As ListItem
         Dim item As ListItem = New ListItem()
         item.Value = "F"
         item.Text = "Folder "
-        result = item
-        Return result
+        Return item
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlddlinscardsavemode() As HtmlSelect
-        Dim result As HtmlSelect
         Dim ctrl As HtmlSelect = New HtmlSelect()
         ddlinscardsavemode = ctrl
         ctrl.TemplateControl = Me
@@ -185,26 +160,22 @@ Partial Public Class op_parametersettings_aspx
         parser.AddParsedSubObject(databaseItem)
         folderItem = __BuildControl__control71()
         parser.AddParsedSubObject(folderItem)
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControltxtinspath() As HtmlInputText
-        Dim result As HtmlInputText
         Dim ctrl As HtmlInputText = New HtmlInputText()
         txtinspath = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "text")
         ctrl.ID = "txtinspath"
         CType(ctrl, IAttributeAccessor).SetAttribute("class", "textbox ")
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlbtnSave() As HtmlButton
-        Dim result As HtmlButton
         Dim ctrl As HtmlButton = New HtmlButton()
         btnSave = ctrl
         ctrl.ID = "btnSave"
@@ -214,13 +185,11 @@ Partial Public Class op_parametersettings_aspx
         CType(ctrl, IAttributeAccessor).SetAttribute("style", "width: 100px;" & vbCrLf & "                        height: 30px")
         Dim parser As IParserAccessor = ctrl
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                        Save [Alt+S]" & vbCrLf & "                    "))
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlDiv1() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim ctrl As HtmlGenericControl = New HtmlGenericControl("div")
         Div1 = ctrl
         ctrl.TemplateControl = Me
@@ -233,8 +202,7 @@ Partial Public Class op_parametersettings_aspx
         saveButton = __BuildControlbtnSave()
         parser.AddParsedSubObject(saveButton)
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                "))
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
@@ -505,18 +473,15 @@ Partial Public Class op_parametersettings_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlUpdatePanel1() As UpdatePanel
-        Dim result As UpdatePanel
         Dim ctrl As UpdatePanel = New UpdatePanel()
         UpdatePanel1 = ctrl
         ctrl.ContentTemplate = New CompiledTemplateBuilder(New BuildTemplateMethod(AddressOf __BuildControl__control11))
         ctrl.ID = "UpdatePanel1"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlform1() As HtmlForm
-        Dim result As HtmlForm
         Dim ctrl As HtmlForm = New HtmlForm()
         form1 = ctrl
         ctrl.ID = "form1"
@@ -534,8 +499,7 @@ Partial Public Class op_parametersettings_aspx
         updatePanel = __BuildControlUpdatePanel1()
         parser.AddParsedSubObject(updatePanel)
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "    "))
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
 End Class

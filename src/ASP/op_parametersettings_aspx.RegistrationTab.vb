@@ -13,12 +13,10 @@ Namespace ASP
         ''' </summary>
         <DebuggerNonUserCode()> _
         Private Function __BuildControl__control36() As ListItem
-            Dim result As ListItem
             Dim item As ListItem = New ListItem()
             item.Value = "S"
             item.Text = "Department Wise"
-            result = item
-            Return result
+            Return item
         End Function
 
         ''' <summary>
@@ -28,7 +26,6 @@ Namespace ASP
         ''' </summary>
         <DebuggerNonUserCode()> _
         Private Function __BuildControlddlpatgeneratemode() As HtmlSelect
-            Dim result As HtmlSelect
             Dim ctrl As HtmlSelect = New HtmlSelect()
             ' The page field is assigned before any setup, so the field and the returned control
             ' are the same instance.
@@ -49,13 +46,11 @@ Namespace ASP
             parser.AddParsedSubObject(item3)
             item4 = Me.__BuildControl__control36()
             parser.AddParsedSubObject(item4)
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()> _
         Private Function __BuildControlchkcollectcharttakebyissu() As HtmlInputCheckBox
-            Dim result As HtmlInputCheckBox
             Dim ctrl As HtmlInputCheckBox = New HtmlInputCheckBox()
             Me.chkcollectcharttakebyissu = ctrl
             ctrl.ID = "chkcollectcharttakebyissu"
@@ -65,8 +60,7 @@ Namespace ASP
             CType(ctrl, IAttributeAccessor).SetAttribute("type", "checkbox")
             ctrl.Name = "chkcollectcharttakebyissu"
             CType(ctrl, IAttributeAccessor).SetAttribute("style", "vertical-align: middle;")
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         ''' <summary>
@@ -75,7 +69,6 @@ Namespace ASP
         ''' </summary>
         <DebuggerNonUserCode()> _
         Private Function __BuildControltxtbackdateediting() As HtmlInputText
-            Dim result As HtmlInputText
             Dim ctrl As HtmlInputText = New HtmlInputText()
             Me.txtbackdateediting = ctrl
             CType(ctrl, IAttributeAccessor).SetAttribute("type", "text")
@@ -89,8 +82,7 @@ Namespace ASP
             ' parse it and handle empty or non-numeric text.
             CType(ctrl, IAttributeAccessor).SetAttribute("onkeyup", "this.value=this.value.replace(/[^0-9]/g,'');")
             CType(ctrl, IAttributeAccessor).SetAttribute("style", "width: 63%")
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         ''' <summary>
@@ -98,22 +90,18 @@ Namespace ASP
         ''' </summary>
         <DebuggerNonUserCode()> _
         Private Function __BuildControl__control38() As ListItem
-            Dim result As ListItem
             Dim item As ListItem = New ListItem()
             item.Value = "D"
             item.Text = "Days"
-            result = item
-            Return result
+            Return item
         End Function
 
         <DebuggerNonUserCode()> _
         Private Function __BuildControl__control39() As ListItem
-            Dim result As ListItem
             Dim item As ListItem = New ListItem()
             item.Value = "H"
             item.Text = "Hours"
-            result = item
-            Return result
+            Return item
         End Function
 
         ''' <summary>
@@ -134,7 +122,6 @@ Namespace ASP
         ''' </summary>
         <DebuggerNonUserCode()> _
         Private Function __BuildControlddlEditmode() As DropDownList
-            Dim result As DropDownList
             Dim ctrl As DropDownList = New DropDownList()
             Me.ddlEditmode = ctrl
             ' The theme skin is applied before ID and items are set. Values set after this call
@@ -144,13 +131,11 @@ Namespace ASP
             ' Options are added to ctrl.Items after the control exists, so they belong to this
             ' list only.
             Me.__BuildControl__control37(ctrl.Items)
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()> _
         Private Function __BuildControlchkenableautochartout() As HtmlInputCheckBox
-            Dim result As HtmlInputCheckBox
             Dim ctrl As HtmlInputCheckBox = New HtmlInputCheckBox()
             Me.chkenableautochartout = ctrl
             ctrl.ID = "chkenableautochartout"
@@ -158,28 +143,23 @@ Namespace ASP
             CType(ctrl, IAttributeAccessor).SetAttribute("type", "checkbox")
             ctrl.Name = "chkenableautochartout"
             CType(ctrl, IAttributeAccessor).SetAttribute("style", "vertical-align: middle;")
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()> _
         Private Function __BuildControl__control40() As ListItem
-            Dim result As ListItem
             Dim item As ListItem = New ListItem()
             item.Value = "C"
             item.Text = "Chart "
-            result = item
-            Return result
+            Return item
         End Function
 
         <DebuggerNonUserCode()> _
         Private Function __BuildControl__control41() As ListItem
-            Dim result As ListItem
             Dim item As ListItem = New ListItem()
             item.Value = "F"
             item.Text = "File "
-            result = item
-            Return result
+            Return item
         End Function
 
         ''' <summary>
@@ -188,7 +168,6 @@ Namespace ASP
         ''' </summary>
         <DebuggerNonUserCode()> _
         Private Function __BuildControlddlkeeprecrdas() As HtmlSelect
-            Dim result As HtmlSelect
             Dim ctrl As HtmlSelect = New HtmlSelect()
             Me.ddlkeeprecrdas = ctrl
             ctrl.ID = "ddlkeeprecrdas"
@@ -199,8 +178,7 @@ Namespace ASP
             parser.AddParsedSubObject(item1)
             item2 = Me.__BuildControl__control41()
             parser.AddParsedSubObject(item2)
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         ''' <summary>
@@ -209,7 +187,6 @@ Namespace ASP
         ''' </summary>
         <DebuggerNonUserCode()> _
         Private Function __BuildControlchkchartwisepatient() As HtmlInputCheckBox
-            Dim result As HtmlInputCheckBox
             Dim ctrl As HtmlInputCheckBox = New HtmlInputCheckBox()
             Me.chkchartwisepatient = ctrl
             ctrl.ID = "chkchartwisepatient"
@@ -217,13 +194,11 @@ Namespace ASP
             CType(ctrl, IAttributeAccessor).SetAttribute("type", "checkbox")
             ctrl.Name = "chkchartwisepatient"
             CType(ctrl, IAttributeAccessor).SetAttribute("style", "vertical-align: middle;")
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()> _
         Private Function __BuildControlchkdisccategoryforBill() As HtmlInputCheckBox
-            Dim result As HtmlInputCheckBox
             Dim ctrl As HtmlInputCheckBox = New HtmlInputCheckBox()
             Me.chkdisccategoryforBill = ctrl
             ctrl.ID = "chkdisccategoryforBill"
@@ -231,13 +206,11 @@ Namespace ASP
             CType(ctrl, IAttributeAccessor).SetAttribute("type", "checkbox")
             ctrl.Name = "chkdisccategoryforBill"
             CType(ctrl, IAttributeAccessor).SetAttribute("style", "vertical-align: middle;")
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()> _
         Private Function __BuildControlchkdiscauthoforBill() As HtmlInputCheckBox
-            Dim result As HtmlInputCheckBox
             Dim ctrl As HtmlInputCheckBox = New HtmlInputCheckBox()
             Me.chkdiscauthoforBill = ctrl
             ctrl.ID = "chkdiscauthoforBill"
@@ -245,8 +218,7 @@ Namespace ASP
             CType(ctrl, IAttributeAccessor).SetAttribute("type", "checkbox")
             ctrl.Name = "chkdiscauthoforBill"
             CType(ctrl, IAttributeAccessor).SetAttribute("style", "vertical-align: middle;")
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         ''' <summary>
@@ -255,14 +227,12 @@ Namespace ASP
         ''' </summary>
         <DebuggerNonUserCode()> _
         Private Function __BuildControltxtforiegnerscheme() As HtmlInputText
-            Dim result As HtmlInputText
             Dim ctrl As HtmlInputText = New HtmlInputText()
             Me.txtforiegnerscheme = ctrl
             CType(ctrl, IAttributeAccessor).SetAttribute("type", "text")
             ctrl.ID = "txtforiegnerscheme"
             CType(ctrl, IAttributeAccessor).SetAttribute("class", "textbox ")
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         ''' <summary>
@@ -271,13 +241,11 @@ Namespace ASP
         ''' </summary>
         <DebuggerNonUserCode()> _
         Private Function __BuildControlhdnforiegnerscheme() As HtmlInputHidden
-            Dim result As HtmlInputHidden
             Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
             Me.hdnforiegnerscheme = ctrl
             CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
             ctrl.ID = "hdnforiegnerscheme"
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         ''' <summary>
@@ -286,35 +254,29 @@ Namespace ASP
         ''' </summary>
         <DebuggerNonUserCode()> _
         Private Function __BuildControlchkrefwithreqonly() As HtmlInputCheckBox
-            Dim result As HtmlInputCheckBox
             Dim ctrl As HtmlInputCheckBox = New HtmlInputCheckBox()
             Me.chkrefwithreqonly = ctrl
             ctrl.ID = "chkrefwithreqonly"
             CType(ctrl, IAttributeAccessor).SetAttribute("type", "checkbox")
             ctrl.Name = "chkrefwithreqonly"
             CType(ctrl, IAttributeAccessor).SetAttribute("style", "vertical-align: middle;")
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()> _
         Private Function __BuildControl__control42() As ListItem
-            Dim result As ListItem
             Dim item As ListItem = New ListItem()
             item.Value = "Y"
             item.Text = "Yes "
-            result = item
-            Return result
+            Return item
         End Function
 
         <DebuggerNonUserCode()> _
         Private Function __BuildControl__control43() As ListItem
-            Dim result As ListItem
             Dim item As ListItem = New ListItem()
             item.Value = "N"
             item.Text = "No "
-            result = item
-            Return result
+            Return item
         End Function
 
         ''' <summary>
@@ -323,7 +285,6 @@ Namespace ASP
         ''' </summary>
         <DebuggerNonUserCode()> _
         Private Function __BuildControlddlconfirmsginissufile() As HtmlSelect
-            Dim result As HtmlSelect
             Dim ctrl As HtmlSelect = New HtmlSelect()
             Me.ddlconfirmsginissufile = ctrl
             ctrl.ID = "ddlconfirmsginissufile"
@@ -334,8 +295,7 @@ Namespace ASP
             parser.AddParsedSubObject(item1)
             item2 = Me.__BuildControl__control43()
             parser.AddParsedSubObject(item2)
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         ''' <summary>
@@ -343,33 +303,28 @@ Namespace ASP
         ''' </summary>
         <DebuggerNonUserCode()> _
         Private Function __BuildControlchkdocattachinconsole() As HtmlInputCheckBox
-            Dim result As HtmlInputCheckBox
             Dim ctrl As HtmlInputCheckBox = New HtmlInputCheckBox()
             Me.chkdocattachinconsole = ctrl
             ctrl.ID = "chkdocattachinconsole"
             CType(ctrl, IAttributeAccessor).SetAttribute("type", "checkbox")
             ctrl.Name = "chkdocattachinconsole"
             CType(ctrl, IAttributeAccessor).SetAttribute("style", "vertical-align: middle;")
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()> _
         Private Function __BuildControlchkpassreqforsavingconsole() As HtmlInputCheckBox
-            Dim result As HtmlInputCheckBox
             Dim ctrl As HtmlInputCheckBox = New HtmlInputCheckBox()
             Me.chkpassreqforsavingconsole = ctrl
             ctrl.ID = "chkpassreqforsavingconsole"
             CType(ctrl, IAttributeAccessor).SetAttribute("type", "checkbox")
             ctrl.Name = "chkpassreqforsavingconsole"
             CType(ctrl, IAttributeAccessor).SetAttribute("style", "vertical-align: middle;")
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()> _
         Private Function __BuildControlchkdepostgbankreq() As HtmlInputCheckBox
-            Dim result As HtmlInputCheckBox
             Dim ctrl As HtmlInputCheckBox = New HtmlInputCheckBox()
             Me.chkdepostgbankreq = ctrl
             ctrl.ID = "chkdepostgbankreq"
@@ -377,8 +332,7 @@ Namespace ASP
             CType(ctrl, IAttributeAccessor).SetAttribute("type", "checkbox")
             ctrl.Name = "chkdepostgbankreq"
             CType(ctrl, IAttributeAccessor).SetAttribute("style", "vertical-align: middle;")
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         ''' <summary>
@@ -387,22 +341,18 @@ Namespace ASP
         ''' </summary>
         <DebuggerNonUserCode()> _
         Private Function __BuildControl__control44() As ListItem
-            Dim result As ListItem
             Dim item As ListItem = New ListItem()
             item.Value = "Y"
             item.Text = "Optional"
-            result = item
-            Return result
+            Return item
         End Function
 
         <DebuggerNonUserCode()> _
         Private Function __BuildControl__control45() As ListItem
-            Dim result As ListItem
             Dim item As ListItem = New ListItem()
             item.Value = "M"
             item.Text = "Mandatory"
-            result = item
-            Return result
+            Return item
         End Function
 
         ''' <summary>
@@ -410,15 +360,13 @@ Namespace ASP
         ''' </summary>
         <DebuggerNonUserCode()> _
         Private Function __BuildControl__control46() As ListItem
-            Dim result As ListItem
             Dim item As ListItem = New ListItem()
             item.Value = "N"
             ' Selected = True makes this option the initial choice even though two options come
             ' before it.
             item.Selected = True
             item.Text = "Not Required"
-            result = item
-            Return result
+            Return item
         End Function
 
         ''' <summary>
@@ -427,7 +375,6 @@ Namespace ASP
         ''' </summary>
         <DebuggerNonUserCode()> _
         Private Function __BuildControlddlFeedback() As HtmlSelect
-            Dim result As HtmlSelect
             Dim ctrl As HtmlSelect = New HtmlSelect()
             Me.ddlFeedback = ctrl
             ctrl.ID = "ddlFeedback"
@@ -440,8 +387,7 @@ Namespace ASP
             parser.AddParsedSubObject(item2)
             item3 = Me.__BuildControl__control46()
             parser.AddParsedSubObject(item3)
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         ''' <summary>
@@ -449,32 +395,26 @@ Namespace ASP
         ''' </summary>
         <DebuggerNonUserCode()> _
         Private Function __BuildControl__control47() As ListItem
-            Dim result As ListItem
             Dim item As ListItem = New ListItem()
             item.Value = "Y"
             item.Text = "Token Based "
-            result = item
-            Return result
+            Return item
         End Function
 
         <DebuggerNonUserCode()> _
         Private Function __BuildControl__control48() As ListItem
-            Dim result As ListItem
             Dim item As ListItem = New ListItem()
             item.Value = "T"
             item.Text = "Time Based"
-            result = item
-            Return result
+            Return item
         End Function
 
         <DebuggerNonUserCode()> _
         Private Function __BuildControl__control49() As ListItem
-            Dim result As ListItem
             Dim item As ListItem = New ListItem()
             item.Value = "N"
             item.Text = "None"
-            result = item
-            Return result
+            Return item
         End Function
 
         ''' <summary>
@@ -483,7 +423,6 @@ Namespace ASP
         ''' </summary>
         <DebuggerNonUserCode()> _
         Private Function __BuildControlddlappomnttype() As HtmlSelect
-            Dim result As HtmlSelect
             Dim ctrl As HtmlSelect = New HtmlSelect()
             Me.ddlappomnttype = ctrl
             ctrl.ID = "ddlappomnttype"
@@ -496,8 +435,7 @@ Namespace ASP
             parser.AddParsedSubObject(item2)
             item3 = Me.__BuildControl__control49()
             parser.AddParsedSubObject(item3)
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         ''' <summary>
@@ -506,7 +444,6 @@ Namespace ASP
         ''' </summary>
         <DebuggerNonUserCode()> _
         Private Function __BuildControltxtblockappotmntbefore() As HtmlInputText
-            Dim result As HtmlInputText
             Dim ctrl As HtmlInputText = New HtmlInputText()
             Me.txtblockappotmntbefore = ctrl
             CType(ctrl, IAttributeAccessor).SetAttribute("type", "text")
@@ -514,8 +451,7 @@ Namespace ASP
             CType(ctrl, IAttributeAccessor).SetAttribute("class", "textbox ")
             ctrl.MaxLength = 3
             CType(ctrl, IAttributeAccessor).SetAttribute("onkeyup", "this.value=this.value.replace(/[^0-9]/g,'');")
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         ''' <summary>
@@ -524,7 +460,6 @@ Namespace ASP
         ''' </summary>
         <DebuggerNonUserCode()> _
         Private Function __BuildControltxtprevsbookvisitdetlfrm() As HtmlInputText
-            Dim result As HtmlInputText
             Dim ctrl As HtmlInputText = New HtmlInputText()
             Me.txtprevsbookvisitdetlfrm = ctrl
             CType(ctrl, IAttributeAccessor).SetAttribute("type", "text")
@@ -532,28 +467,23 @@ Namespace ASP
             CType(ctrl, IAttributeAccessor).SetAttribute("class", "textbox ")
             ctrl.MaxLength = 3
             CType(ctrl, IAttributeAccessor).SetAttribute("onkeyup", "this.value=this.value.replace(/[^0-9]/g,'');")
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()> _
         Private Function __BuildControl__control50() As ListItem
-            Dim result As ListItem
             Dim item As ListItem = New ListItem()
             item.Value = "Y"
             item.Text = "Yes "
-            result = item
-            Return result
+            Return item
         End Function
 
         <DebuggerNonUserCode()> _
         Private Function __BuildControl__control51() As ListItem
-            Dim result As ListItem
             Dim item As ListItem = New ListItem()
             item.Value = "N"
             item.Text = "No "
-            result = item
-            Return result
+            Return item
         End Function
 
         ''' <summary>
@@ -562,12 +492,10 @@ Namespace ASP
         ''' </summary>
         <DebuggerNonUserCode()> _
         Private Function __BuildControl__control52() As ListItem
-            Dim result As ListItem
             Dim item As ListItem = New ListItem()
             item.Value = "R"
             item.Text = "Not Required "
-            result = item
-            Return result
+            Return item
         End Function
 
         ''' <summary>
@@ -576,7 +504,6 @@ Namespace ASP
         ''' </summary>
         <DebuggerNonUserCode()> _
         Private Function __BuildControlddlappbookigsms() As HtmlSelect
-            Dim result As HtmlSelect
             Dim ctrl As HtmlSelect = New HtmlSelect()
             Me.ddlappbookigsms = ctrl
             ctrl.ID = "ddlappbookigsms"
@@ -589,8 +516,7 @@ Namespace ASP
             parser.AddParsedSubObject(item2)
             item3 = Me.__BuildControl__control52()
             parser.AddParsedSubObject(item3)
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         ''' <summary>
@@ -598,15 +524,13 @@ Namespace ASP
         ''' </summary>
         <DebuggerNonUserCode()> _
         Private Function __BuildControlchkgeneratemrdserial() As HtmlInputCheckBox
-            Dim result As HtmlInputCheckBox
             Dim ctrl As HtmlInputCheckBox = New HtmlInputCheckBox()
             Me.chkgeneratemrdserial = ctrl
             ctrl.ID = "chkgeneratemrdserial"
             CType(ctrl, IAttributeAccessor).SetAttribute("type", "checkbox")
             ctrl.Name = "chkgeneratemrdserial"
             CType(ctrl, IAttributeAccessor).SetAttribute("style", "vertical-align: middle;")
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         ''' <summary>
@@ -615,48 +539,40 @@ Namespace ASP
         ''' </summary>
         <DebuggerNonUserCode()> _
         Private Function __BuildControlchkresetmrdyearly() As HtmlInputCheckBox
-            Dim result As HtmlInputCheckBox
             Dim ctrl As HtmlInputCheckBox = New HtmlInputCheckBox()
             Me.chkresetmrdyearly = ctrl
             ctrl.ID = "chkresetmrdyearly"
             CType(ctrl, IAttributeAccessor).SetAttribute("type", "checkbox")
             ctrl.Name = "chkresetmrdyearly"
             CType(ctrl, IAttributeAccessor).SetAttribute("style", "vertical-align: middle;")
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()> _
         Private Function __BuildControlchkincltyp2patientinissufile() As HtmlInputCheckBox
-            Dim result As HtmlInputCheckBox
             Dim ctrl As HtmlInputCheckBox = New HtmlInputCheckBox()
             Me.chkincltyp2patientinissufile = ctrl
             ctrl.ID = "chkincltyp2patientinissufile"
             CType(ctrl, IAttributeAccessor).SetAttribute("type", "checkbox")
             ctrl.Name = "chkincltyp2patientinissufile"
             CType(ctrl, IAttributeAccessor).SetAttribute("style", "vertical-align: middle;")
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()> _
         Private Function __BuildControl__control53() As ListItem
-            Dim result As ListItem
             Dim item As ListItem = New ListItem()
             item.Value = "Y"
             item.Text = "Yes "
-            result = item
-            Return result
+            Return item
         End Function
 
         <DebuggerNonUserCode()> _
         Private Function __BuildControl__control54() As ListItem
-            Dim result As ListItem
             Dim item As ListItem = New ListItem()
             item.Value = "N"
             item.Text = "No"
-            result = item
-            Return result
+            Return item
         End Function
 
         ''' <summary>
@@ -665,7 +581,6 @@ Namespace ASP
         ''' </summary>
         <DebuggerNonUserCode()> _
         Private Function __BuildControlddlcomplvisitatreg() As HtmlSelect
-            Dim result As HtmlSelect
             Dim ctrl As HtmlSelect = New HtmlSelect()
             Me.ddlcomplvisitatreg = ctrl
             ctrl.ID = "ddlcomplvisitatreg"
@@ -676,8 +591,7 @@ Namespace ASP
             parser.AddParsedSubObject(item1)
             item2 = Me.__BuildControl__control54()
             parser.AddParsedSubObject(item2)
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         ''' <summary>
@@ -686,14 +600,12 @@ Namespace ASP
         ''' </summary>
         <DebuggerNonUserCode()> _
         Private Function __BuildControltxtdefaultnationality() As HtmlInputText
-            Dim result As HtmlInputText
             Dim ctrl As HtmlInputText = New HtmlInputText()
             Me.txtdefaultnationality = ctrl
             CType(ctrl, IAttributeAccessor).SetAttribute("type", "text")
             ctrl.ID = "txtdefaultnationality"
             CType(ctrl, IAttributeAccessor).SetAttribute("class", "textbox ")
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         ''' <summary>
@@ -702,13 +614,11 @@ Namespace ASP
         ''' </summary>
         <DebuggerNonUserCode()> _
         Private Function __BuildControlhdndefaultnationality() As HtmlInputHidden
-            Dim result As HtmlInputHidden
             Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
             Me.hdndefaultnationality = ctrl
             CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
             ctrl.ID = "hdndefaultnationality"
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         ''' <summary>
@@ -716,7 +626,6 @@ Namespace ASP
         ''' </summary>
         <DebuggerNonUserCode()> _
         Private Function __BuildControlhidtxtnationality() As HtmlInputHidden
-            Dim result As HtmlInputHidden
             Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
             Me.hidtxtnationality = ctrl
             CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
@@ -724,28 +633,23 @@ Namespace ASP
             ' Sets an explicit empty value, so the first render posts back an empty string rather
             ' than omitting the field's value.
             ctrl.Value = ""
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()> _
         Private Function __BuildControl__control55() As ListItem
-            Dim result As ListItem
             Dim item As ListItem = New ListItem()
             item.Value = "Y"
             item.Text = "Yes "
-            result = item
-            Return result
+            Return item
         End Function
 
         <DebuggerNonUserCode()> _
         Private Function __BuildControl__control56() As ListItem
-            Dim result As ListItem
             Dim item As ListItem = New ListItem()
             item.Value = "N"
             item.Text = "No"
-            result = item
-            Return result
+            Return item
         End Function
 
         ''' <summary>
@@ -753,7 +657,6 @@ Namespace ASP
         ''' </summary>
         <DebuggerNonUserCode()> _
         Private Function __BuildControlddlregwithemiratescard() As HtmlSelect
-            Dim result As HtmlSelect
             Dim ctrl As HtmlSelect = New HtmlSelect()
             Me.ddlregwithemiratescard = ctrl
             ctrl.ID = "ddlregwithemiratescard"
@@ -764,8 +667,7 @@ Namespace ASP
             parser.AddParsedSubObject(item1)
             item2 = Me.__BuildControl__control56()
             parser.AddParsedSubObject(item2)
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         ''' <summary>
@@ -774,15 +676,13 @@ Namespace ASP
         ''' </summary>
         <DebuggerNonUserCode()> _
         Private Function __BuildControlchkregionmandatory() As HtmlInputCheckBox
-            Dim result As HtmlInputCheckBox
             Dim ctrl As HtmlInputCheckBox = New HtmlInputCheckBox()
             Me.chkregionmandatory = ctrl
             ctrl.ID = "chkregionmandatory"
             CType(ctrl, IAttributeAccessor).SetAttribute("type", "checkbox")
             ctrl.Name = "chkregionmandatory"
             CType(ctrl, IAttributeAccessor).SetAttribute("style", "vertical-align: middle;")
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
     End Class

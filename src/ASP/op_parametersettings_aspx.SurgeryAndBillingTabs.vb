@@ -7,133 +7,110 @@ Namespace ASP
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlhdnguest() As HtmlInputHidden
-            Dim result As HtmlInputHidden
             Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
             Me.hdnguest = ctrl
             CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
             ctrl.ID = "hdnguest"
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControltxt1stassistant() As HtmlInputText
-            Dim result As HtmlInputText
             Dim ctrl As HtmlInputText = New HtmlInputText()
             Me.txt1stassistant = ctrl
             CType(ctrl, IAttributeAccessor).SetAttribute("type", "text")
             ctrl.ID = "txt1stassistant"
             CType(ctrl, IAttributeAccessor).SetAttribute("class", "textbox ")
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlhdn1stassistant() As HtmlInputHidden
-            Dim result As HtmlInputHidden
             Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
             Me.hdn1stassistant = ctrl
             CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
             ctrl.ID = "hdn1stassistant"
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControltxt2ndassistant() As HtmlInputText
-            Dim result As HtmlInputText
             Dim ctrl As HtmlInputText = New HtmlInputText()
             Me.txt2ndassistant = ctrl
             CType(ctrl, IAttributeAccessor).SetAttribute("type", "text")
             ctrl.ID = "txt2ndassistant"
             CType(ctrl, IAttributeAccessor).SetAttribute("class", "textbox ")
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlhdn2ndassistant() As HtmlInputHidden
-            Dim result As HtmlInputHidden
             Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
             Me.hdn2ndassistant = ctrl
             CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
             ctrl.ID = "hdn2ndassistant"
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControltxt3rdassistant() As HtmlInputText
-            Dim result As HtmlInputText
             Dim ctrl As HtmlInputText = New HtmlInputText()
             Me.txt3rdassistant = ctrl
             CType(ctrl, IAttributeAccessor).SetAttribute("type", "text")
             ctrl.ID = "txt3rdassistant"
             CType(ctrl, IAttributeAccessor).SetAttribute("class", "textbox ")
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlhdn3rdassistant() As HtmlInputHidden
-            Dim result As HtmlInputHidden
             Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
             Me.hdn3rdassistant = ctrl
             CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
             ctrl.ID = "hdn3rdassistant"
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControltxtanes1st() As HtmlInputText
-            Dim result As HtmlInputText
             Dim ctrl As HtmlInputText = New HtmlInputText()
             Me.txtanes1st = ctrl
             CType(ctrl, IAttributeAccessor).SetAttribute("type", "text")
             ctrl.ID = "txtanes1st"
             CType(ctrl, IAttributeAccessor).SetAttribute("class", "textbox ")
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlhdnanes1st() As HtmlInputHidden
-            Dim result As HtmlInputHidden
             Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
             Me.hdnanes1st = ctrl
             CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
             ctrl.ID = "hdnanes1st"
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControltxtanes2nd() As HtmlInputText
-            Dim result As HtmlInputText
             Dim ctrl As HtmlInputText = New HtmlInputText()
             Me.txtanes2nd = ctrl
             CType(ctrl, IAttributeAccessor).SetAttribute("type", "text")
             ctrl.ID = "txtanes2nd"
             CType(ctrl, IAttributeAccessor).SetAttribute("class", "textbox ")
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlhdnanes2nd() As HtmlInputHidden
-            Dim result As HtmlInputHidden
             Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
             Me.hdnanes2nd = ctrl
             CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
             ctrl.ID = "hdnanes2nd"
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControltab_3_contents() As HtmlGenericControl
-            Dim result As HtmlGenericControl
             Dim ctrl As HtmlGenericControl = New HtmlGenericControl("div")
             Me.tab_3_contents = ctrl
             ctrl.TemplateControl = Me
@@ -370,13 +347,11 @@ Namespace ASP
             ctrlHdnanes2nd = Me.__BuildControlhdnanes2nd()
             parser.AddParsedSubObject(ctrlHdnanes2nd)
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                                </td>" & vbCrLf & "                                            </tr>" & vbCrLf & "                                        </table>" & vbCrLf & "                                    </div>" & vbCrLf & "                                "))
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlchkstaffintegration() As HtmlInputCheckBox
-            Dim result As HtmlInputCheckBox
             Dim ctrl As HtmlInputCheckBox = New HtmlInputCheckBox()
             Me.chkstaffintegration = ctrl
             ctrl.TemplateControl = Me
@@ -385,63 +360,53 @@ Namespace ASP
             CType(ctrl, IAttributeAccessor).SetAttribute("type", "checkbox")
             ctrl.Name = "chkstaffintegration"
             CType(ctrl, IAttributeAccessor).SetAttribute("style", "vertical-align: middle;")
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControltxtcreditaccforstaff() As HtmlInputText
-            Dim result As HtmlInputText
             Dim ctrl As HtmlInputText = New HtmlInputText()
             Me.txtcreditaccforstaff = ctrl
             ctrl.TemplateControl = Me
             CType(ctrl, IAttributeAccessor).SetAttribute("type", "text")
             ctrl.ID = "txtcreditaccforstaff"
             CType(ctrl, IAttributeAccessor).SetAttribute("class", "textbox ")
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlhdncreditaccforstaff() As HtmlInputHidden
-            Dim result As HtmlInputHidden
             Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
             Me.hdncreditaccforstaff = ctrl
             ctrl.TemplateControl = Me
             CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
             ctrl.ID = "hdncreditaccforstaff"
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControltxtstaffscheme() As HtmlInputText
-            Dim result As HtmlInputText
             Dim ctrl As HtmlInputText = New HtmlInputText()
             Me.txtstaffscheme = ctrl
             ctrl.TemplateControl = Me
             CType(ctrl, IAttributeAccessor).SetAttribute("type", "text")
             ctrl.ID = "txtstaffscheme"
             CType(ctrl, IAttributeAccessor).SetAttribute("class", "textbox ")
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlhdnstaffscheme() As HtmlInputHidden
-            Dim result As HtmlInputHidden
             Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
             Me.hdnstaffscheme = ctrl
             ctrl.TemplateControl = Me
             CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
             ctrl.ID = "hdnstaffscheme"
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlchkconsultfeemodi() As HtmlInputCheckBox
-            Dim result As HtmlInputCheckBox
             Dim ctrl As HtmlInputCheckBox = New HtmlInputCheckBox()
             Me.chkconsultfeemodi = ctrl
             ctrl.TemplateControl = Me
@@ -450,13 +415,11 @@ Namespace ASP
             CType(ctrl, IAttributeAccessor).SetAttribute("type", "checkbox")
             ctrl.Name = "chkconsultfeemodi"
             CType(ctrl, IAttributeAccessor).SetAttribute("style", "vertical-align: middle;")
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlchkregfeemodi() As HtmlInputCheckBox
-            Dim result As HtmlInputCheckBox
             Dim ctrl As HtmlInputCheckBox = New HtmlInputCheckBox()
             Me.chkregfeemodi = ctrl
             ctrl.TemplateControl = Me
@@ -465,13 +428,11 @@ Namespace ASP
             CType(ctrl, IAttributeAccessor).SetAttribute("type", "checkbox")
             ctrl.Name = "chkregfeemodi"
             CType(ctrl, IAttributeAccessor).SetAttribute("style", "vertical-align: middle;")
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlchkadvbookfee() As HtmlInputCheckBox
-            Dim result As HtmlInputCheckBox
             Dim ctrl As HtmlInputCheckBox = New HtmlInputCheckBox()
             Me.chkadvbookfee = ctrl
             ctrl.TemplateControl = Me
@@ -480,13 +441,11 @@ Namespace ASP
             CType(ctrl, IAttributeAccessor).SetAttribute("type", "checkbox")
             ctrl.Name = "chkadvbookfee"
             CType(ctrl, IAttributeAccessor).SetAttribute("style", "vertical-align: middle;")
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlchkspclfee() As HtmlInputCheckBox
-            Dim result As HtmlInputCheckBox
             Dim ctrl As HtmlInputCheckBox = New HtmlInputCheckBox()
             Me.chkspclfee = ctrl
             ctrl.TemplateControl = Me
@@ -495,13 +454,11 @@ Namespace ASP
             CType(ctrl, IAttributeAccessor).SetAttribute("type", "checkbox")
             ctrl.Name = "chkspclfee"
             CType(ctrl, IAttributeAccessor).SetAttribute("style", "vertical-align: middle;")
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlchkmodirateinbilling() As HtmlInputCheckBox
-            Dim result As HtmlInputCheckBox
             Dim ctrl As HtmlInputCheckBox = New HtmlInputCheckBox()
             Me.chkmodirateinbilling = ctrl
             ctrl.TemplateControl = Me
@@ -510,8 +467,7 @@ Namespace ASP
             CType(ctrl, IAttributeAccessor).SetAttribute("type", "checkbox")
             ctrl.Name = "chkmodirateinbilling"
             CType(ctrl, IAttributeAccessor).SetAttribute("style", "vertical-align: middle;")
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
     End Class
 End Namespace
