@@ -22,8 +22,6 @@ Partial Class OP_ParameterSettings
     ''' </summary>
     Sub LoadData()
         Try
-            ' genFn is used only to format the minimum date of birth.
-            Dim genFn As New GenFunction
             ' Session("HoCode") must be set. If it is missing, ToString throws, the Catch logs it
             ' and no field is filled. Reading a column the result does not have also throws,
             ' because DataRow.Item raises ArgumentException, and loading stops at that field.
@@ -379,7 +377,7 @@ Partial Class OP_ParameterSettings
                 ' The If operator evaluates only the chosen branch, so GetDateString is never
                 ' called with DBNull. IIf, used on the other lines, evaluates both of its
                 ' arguments.
-                txtminimumdob.Value() = If(IsDBNull(dtParamData.Rows(0).Item("OPD_MINDOB")), "", genFn.GetDateString(dtParamData.Rows(0).Item("OPD_MINDOB"), "dd/MM/yyyy"))
+                txtminimumdob.Value() = If(IsDBNull(dtParamData.Rows(0).Item("OPD_MINDOB")), "", _genFun.GetDateString(dtParamData.Rows(0).Item("OPD_MINDOB"), "dd/MM/yyyy"))
                 ' Only "C" or "U" change the selection. Other values keep the current one.
                 If dtParamData.Rows(0).Item("OPC_NEWREGTYPE").ToString() = "C" Then
                     rdRegtype.SelectedValue() = "C"
@@ -689,8 +687,7 @@ Partial Class OP_ParameterSettings
             ' The exception is logged with the method name, the message and the request URL, and
             ' then swallowed. The page renders with whatever fields were filled before the
             ' failure, and no error is shown.
-            Dim objgenfunc As New GenFunction
-            objgenfunc.AddToLogFile("Method : " & System.Reflection.MethodBase.GetCurrentMethod().Name() & " , Exception: " & ex.Message & " Exception Path : " & HttpContext.Current.Request.RawUrl, ex, "", "")
+            _genFun.AddToLogFile("Method : " & System.Reflection.MethodBase.GetCurrentMethod().Name() & " , Exception: " & ex.Message & " Exception Path : " & HttpContext.Current.Request.RawUrl, ex, "", "")
         End Try
     End Sub
 

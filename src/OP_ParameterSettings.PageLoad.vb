@@ -56,10 +56,8 @@ Partial Class OP_ParameterSettings
 
 #Region "Load Patient Type"
     Sub patientType()
-        Dim oBLU As Cylaza.Mediware.CAS.Domain.RegistrationBLL
-        oBLU = New Cylaza.Mediware.CAS.Domain.RegistrationBLL()
         Dim Pt_type As DataTable
-        Pt_type = oBLU.Getpatienttype("")
+        Pt_type = _registrationBLL.Getpatienttype("")
 
         ' When no table comes back, the list is left unbound and the page still loads, just with
         ' an empty patient-type list.
